@@ -119,6 +119,7 @@ Partial Class Form1
         Me.RichTextBox1.Size = New System.Drawing.Size(0, 0)
         Me.RichTextBox1.TabIndex = 7
         Me.RichTextBox1.Text = resources.GetString("RichTextBox1.Text")
+        Me.RichTextBox1.WordWrap = False
         '
         'WebBrowser1
         '

@@ -70,6 +70,7 @@ Public Class Form1
             My.Settings.Upgrade()
             My.Settings.CallUpgrade = False
         End If
+        SettingsLoader()
         ' This handler stays in force for the rest of the Sub, not just for the network block. Any
         ' error before skip, including a failed Ping, jumps straight to skip.
         On Error GoTo skip ' active users crashes with no connection AND no previous start month.
@@ -757,7 +758,7 @@ skip:
                 Form3.MaterialRadioButton2.Checked = True
             End If
             My.Settings.TrayIcon = CG_MC
-            If My.Settings.TrayIcon = "red" Then
+            If My.Settings.TrayIcon = "black" Then
                 Form3.MaterialRadioButton6.Checked = True
             ElseIf My.Settings.TrayIcon = "coloursmall" Then
                 Form3.MaterialRadioButton1.Checked = True
