@@ -39,15 +39,37 @@ Module Ui
         End While
     End Sub
 
-    ''' <summary>The program as My.MyApplication starts it: Form1 loaded, hidden in the tray.</summary>
+    ''' <summary>The program as My.MyApplication starts it: Form1 loaded on default settings, hidden in the tray.</summary>
     Function Started() As MyProject.MyForms
-        If Not MyProject.Forms.Form1.Visible AndAlso Not loaded Then
+        If MyProject.Forms.Form1 IsNot loaded Then
             MySettings.Default.Reset()
-            MyProject.Forms.Form1.Show()
+            IO.File.Delete(SettingsFile)
+            loaded = MyProject.Forms.Form1
+            loaded.Show()
             Pump(300)
-            loaded = True
         End If
         Return MyProject.Forms
     End Function
-    Private loaded As Boolean
+    Private loaded As Form1
+
+    ReadOnly Property SettingsFile As String
+        Get
+            Return Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/ColourGrab/settings.txt"
+        End Get
+    End Property
+
+    ''' <summary>Raises a control's event as the user's mouse would, through its On... method.</summary>
+    Sub Raise(target As Object, eventName As String, Optional args As EventArgs = Nothing)
+        If args Is Nothing Then args = If(eventName.StartsWith("Mouse") AndAlso eventName <> "MouseEnter" AndAlso eventName <> "MouseLeave", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0), EventArgs.Empty)
+        target.GetType().GetMethod("On" & eventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    Sub Click(target As Object)
+        Raise(target, "Click")
+    End Sub
+
+    ''' <summary>Calls one of a form's own handlers, for events a test cannot raise on the control.</summary>
+    Sub Handle(form As Object, handler As String, args As EventArgs)
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, args})
+    End Sub
 End Module
