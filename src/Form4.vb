@@ -19,7 +19,6 @@ Public Class Form4
     Private Sub Form4_MouseClick(sender As Object, e As MouseEventArgs) Handles Me.MouseClick
         Dim colour As Color = CType(Me.BackgroundImage, Bitmap).GetPixel(e.X, e.Y)
         Dim hex As String = ColorTranslator.ToHtml(colour)
-        Dim rgb As String = colour.R & ", " & colour.G & ", " & colour.B
 
         ' DropperSender "0" adds a recent colour, the older ones moving down; a slot name fills it.
         If Form3.DropperSender = "0" Then
@@ -27,20 +26,11 @@ Public Class Form4
                 My.Settings("RC" & i) = My.Settings("RC" & (i - 1))
             Next
             My.Settings.RC1 = hex
-        ElseIf Form3.DropperSender.StartsWith("P") Then
-            My.Settings("PC" & Form3.DropperSender.Substring(1)) = hex
         Else
-            My.Settings("RC" & Form3.DropperSender) = hex
+            My.Settings(Form3.SlotSetting(Form3.DropperSender)) = hex
         End If
-
-        If My.Settings.CTC = "HEX" Then
-            Clipboard.SetText(If(My.Settings.CopyHEXSign, hex, hex.Replace("#", "")))
-        Else
-            Clipboard.SetText(rgb)
-        End If
-        Form3.SelectedColour.BackColor = colour
-        Form3.CODE_HEX.Text = hex.Replace("#", "")
-        Form3.CODE_RGB.Text = rgb
+        Form3.CopyColour(colour)
+        Form3.ShowColour(colour)
         Form3.ShowColours()
 
         ' The grab ends as Escape ends it in Form1.Timer2.
