@@ -254,6 +254,7 @@ skip:
 
         'Check for updates
         BackgroundWorker1.RunWorkerAsync()
+        Form3.Timer3.Enabled = True
 
     End Sub
 
