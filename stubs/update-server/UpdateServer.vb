@@ -7,7 +7,7 @@ Module UpdateServer
 
     Sub Main(args As String())
         Dim reply As String = "<cg>" & args(0) & " </cg>" & vbLf & "<cglink>" & args(1) & "</cglink>" & vbLf
-        Dim certificate As New X509Certificate2(If(args.Length > 2, args(2), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../update-server.pfx")), "")
+        Dim certificate As New X509Certificate2(If(args.Length > 2, args(2), "/etc/colourdock-update-server/update-server.pfx"), "")
         Dim listener As New TcpListener(IPAddress.Loopback, 443)
         listener.Start()
         Console.WriteLine("serving " & args(0))

@@ -1,9 +1,11 @@
 #!/bin/bash
 # Points ColourDock's update check at stubs/update-server on this machine (run as root):
 # www.github.com (pinged first) and updates.example resolve to the loopback address, and a
-# certificate made here for updates.example is written beside the server and trusted by Mono.
+# certificate made here for updates.example is kept in /etc/colourdock-update-server, where the
+# server reads it, and trusted by Mono. One certificate serves every checkout on the machine.
 set -euo pipefail
-here="$(cd "$(dirname "$0")" && pwd)"
+here=/etc/colourdock-update-server
+mkdir -p "$here"
 grep -q "updates.example" /etc/hosts || echo "127.0.0.1 www.github.com updates.example" >> /etc/hosts
 if [ ! -f "$here/update-server.pfx" ]; then
   openssl req -x509 -newkey rsa:2048 -nodes -days 3650 -subj "/CN=updates.example" \
