@@ -3,8 +3,10 @@ Partial Public Class Form3
 
     ''' <summary>
     ''' Exit ends the program through Form1, the main form, whose FormClosing saves the settings.
+    ''' The tray icon goes first: under Mono one left to the finalizer throws once X is closed.
     ''' </summary>
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        Form1.NotifyIcon1.Dispose()
         Form1.Close()
     End Sub
 

@@ -30,6 +30,19 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub SettingsAndTheirDefaultsSurviveARestart()
+        Ui.Run(Sub()
+                   Ui.Started()
+                   MySettings.Default.Theme = "dark"
+                   MySettings.Default.Save()
+                   MySettings.Default.Reload()
+                   Assert.Equal("dark", MySettings.Default.Theme)
+                   Assert.Equal("C", MySettings.Default.HotKey_Chr)
+                   MySettings.Default.Reset()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub MaterialColoursShowsTheChosenHue()
         Ui.Run(Sub()
                    Dim form3 = Ui.Started().Form3
