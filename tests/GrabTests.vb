@@ -12,11 +12,6 @@ Public Class GrabTests
         Ui.Raise(form4, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 150, 150, 0))
     End Sub
 
-    Private Shared Sub Keys(action As String, key As String)
-        Process.Start("xdotool", action & " " & key).WaitForExit()
-        Ui.Pump(300)
-    End Sub
-
     <Fact>
     Sub TrayDoubleClickGrabsTheColourUnderTheClickAndTheNextMovesItDown()
         Ui.Run(Sub()
@@ -51,12 +46,10 @@ Public Class GrabTests
     Sub AltAndTheHotkeyStartAGrabAndEscapeEndsItWithNothingChanged()
         Ui.Run(Sub()
                    Dim forms = Ui.Started()
-                   Keys("keydown", "alt+c")
-                   Keys("keyup", "alt+c")
+                   Ui.Press("alt+c")
                    Assert.True(forms.Form4.Visible)
                    Assert.Equal("0", forms.Form3.DropperSender)
-                   Keys("keydown", "Escape")
-                   Keys("keyup", "Escape")
+                   Ui.Press("Escape")
                    Assert.False(Application.OpenForms.OfType(Of Form4)().Any())
                    Assert.Equal("", MySettings.Default.RC1)
                    Assert.False(forms.Form3.Timer1.Enabled)

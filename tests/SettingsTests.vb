@@ -55,15 +55,10 @@ Public Class SettingsTests
                    Ui.Click(forms.Form3.Button6)
                    Assert.Equal("G", MySettings.Default.HotKey_Chr)
                    For Each key In {"alt+c", "alt+g"}
-                       Process.Start("xdotool", "keydown " & key).WaitForExit()
-                       Ui.Pump(300)
-                       Process.Start("xdotool", "keyup " & key).WaitForExit()
-                       Ui.Pump(300)
+                       Ui.Press(key)
                        Assert.Equal(key = "alt+g", Application.OpenForms.OfType(Of Form4)().Any())
                    Next
-                   Process.Start("xdotool", "keydown Escape").WaitForExit()
-                   Ui.Pump(300)
-                   Process.Start("xdotool", "keyup Escape").WaitForExit()
+                   Ui.Press("Escape")
                    Ui.Click(forms.Form3.Button8)
                End Sub)
     End Sub

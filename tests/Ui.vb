@@ -64,6 +64,14 @@ Module Ui
         target.GetType().GetMethod("On" & eventName, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
+    ''' <summary>Holds keys down on the X server for a while, as Form1's key polling needs, then lets go.</summary>
+    Sub Press(keys As String)
+        For Each action As String In {"keydown", "keyup"}
+            Process.Start("xdotool", action & " " & keys).WaitForExit()
+            Pump(300)
+        Next
+    End Sub
+
     Sub Click(target As Object)
         Raise(target, "Click")
     End Sub
