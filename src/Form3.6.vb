@@ -47,9 +47,9 @@ Partial Public Class Form3
     Private Sub ShowBack(back As PictureBox)
         For Each button As PictureBox In {PalettesBack, SettingsBack}
             button.Visible = button Is back
-            button.Left = If(button Is back, 0, -45)
+            button.Left = If(button Is back, 0, -button.Width)
         Next
-        Label55.Left = If(back Is Nothing, 6, 45)
+        Label55.Left = If(back Is Nothing, 6, back.Width)
     End Sub
 
     ''' <summary>
