@@ -21,7 +21,7 @@ Partial Class Form3
         MaterialCheckBox10.AutoSize = True
         MaterialCheckBox10.Depth = 0
         MaterialCheckBox10.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox10.Location = New System.Drawing.Point(506, 206)
+        MaterialCheckBox10.Location = New System.Drawing.Point(261, 206)
         MaterialCheckBox10.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox10.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox10.MouseState = MaterialSkin.MouseState.HOVER
@@ -48,7 +48,7 @@ Partial Class Form3
         MaterialCheckBox3.AutoSize = True
         MaterialCheckBox3.Depth = 0
         MaterialCheckBox3.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox3.Location = New System.Drawing.Point(506, 166)
+        MaterialCheckBox3.Location = New System.Drawing.Point(261, 166)
         MaterialCheckBox3.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox3.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox3.MouseState = MaterialSkin.MouseState.HOVER
@@ -108,7 +108,7 @@ Partial Class Form3
         MaterialCheckBox9.AutoSize = True
         MaterialCheckBox9.Depth = 0
         MaterialCheckBox9.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox9.Location = New System.Drawing.Point(506, 126)
+        MaterialCheckBox9.Location = New System.Drawing.Point(261, 126)
         MaterialCheckBox9.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox9.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox9.MouseState = MaterialSkin.MouseState.HOVER
@@ -124,7 +124,7 @@ Partial Class Form3
         MaterialRadioButton2.AutoSize = True
         MaterialRadioButton2.Depth = 0
         MaterialRadioButton2.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialRadioButton2.Location = New System.Drawing.Point(506, 45)
+        MaterialRadioButton2.Location = New System.Drawing.Point(261, 45)
         MaterialRadioButton2.Margin = New System.Windows.Forms.Padding(0)
         MaterialRadioButton2.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialRadioButton2.MouseState = MaterialSkin.MouseState.HOVER
@@ -141,7 +141,7 @@ Partial Class Form3
         MaterialRadioButton4.AutoSize = True
         MaterialRadioButton4.Depth = 0
         MaterialRadioButton4.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialRadioButton4.Location = New System.Drawing.Point(506, 5)
+        MaterialRadioButton4.Location = New System.Drawing.Point(261, 5)
         MaterialRadioButton4.Margin = New System.Windows.Forms.Padding(0)
         MaterialRadioButton4.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialRadioButton4.MouseState = MaterialSkin.MouseState.HOVER
@@ -158,7 +158,7 @@ Partial Class Form3
         MaterialCheckBox2.AutoSize = True
         MaterialCheckBox2.Depth = 0
         MaterialCheckBox2.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox2.Location = New System.Drawing.Point(506, 86)
+        MaterialCheckBox2.Location = New System.Drawing.Point(261, 86)
         MaterialCheckBox2.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox2.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox2.MouseState = MaterialSkin.MouseState.HOVER
@@ -551,7 +551,7 @@ Partial Class Form3
         MaterialCheckBox8.AutoSize = True
         MaterialCheckBox8.Depth = 0
         MaterialCheckBox8.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox8.Location = New System.Drawing.Point(490, 86)
+        MaterialCheckBox8.Location = New System.Drawing.Point(245, 86)
         MaterialCheckBox8.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox8.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox8.MouseState = MaterialSkin.MouseState.HOVER
@@ -569,7 +569,7 @@ Partial Class Form3
         MaterialCheckBox7.CheckState = System.Windows.Forms.CheckState.Checked
         MaterialCheckBox7.Depth = 0
         MaterialCheckBox7.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox7.Location = New System.Drawing.Point(490, 166)
+        MaterialCheckBox7.Location = New System.Drawing.Point(245, 166)
         MaterialCheckBox7.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox7.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox7.MouseState = MaterialSkin.MouseState.HOVER
@@ -585,7 +585,7 @@ Partial Class Form3
         MaterialCheckBox1.AutoSize = True
         MaterialCheckBox1.Depth = 0
         MaterialCheckBox1.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox1.Location = New System.Drawing.Point(490, 6)
+        MaterialCheckBox1.Location = New System.Drawing.Point(245, 6)
         MaterialCheckBox1.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox1.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox1.MouseState = MaterialSkin.MouseState.HOVER
@@ -601,7 +601,7 @@ Partial Class Form3
         MaterialCheckBox6.AutoSize = True
         MaterialCheckBox6.Depth = 0
         MaterialCheckBox6.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox6.Location = New System.Drawing.Point(490, 126)
+        MaterialCheckBox6.Location = New System.Drawing.Point(245, 126)
         MaterialCheckBox6.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox6.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox6.MouseState = MaterialSkin.MouseState.HOVER
@@ -617,7 +617,7 @@ Partial Class Form3
         MaterialCheckBox4.AutoSize = True
         MaterialCheckBox4.Depth = 0
         MaterialCheckBox4.Font = New System.Drawing.Font("Roboto", 10.0!)
-        MaterialCheckBox4.Location = New System.Drawing.Point(490, 46)
+        MaterialCheckBox4.Location = New System.Drawing.Point(245, 46)
         MaterialCheckBox4.Margin = New System.Windows.Forms.Padding(0)
         MaterialCheckBox4.MouseLocation = New System.Drawing.Point(-1, -1)
         MaterialCheckBox4.MouseState = MaterialSkin.MouseState.HOVER

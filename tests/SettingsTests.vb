@@ -33,6 +33,31 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub EveryToggleShowsInsideItsSettingsPage()
+        Ui.Run(Sub()
+                   Dim forms = Ui.Started()
+                   forms.Form3.Show()
+                   Ui.Pump(200)
+                   For Each page As Panel In {forms.Form3.Settings_General, forms.Form3.Settings_Theme, forms.Form3.Settings_Copy, forms.Form3.Settings_Icon, forms.Form3.Settings_Hotkey}
+                       Dim toggles = New List(Of Control)
+                       Dim open As New Queue(Of Control)({page})
+                       While open.Count > 0
+                           For Each child As Control In open.Dequeue().Controls
+                               open.Enqueue(child)
+                               If TypeOf child Is MaterialSkin.Controls.MaterialCheckBox OrElse TypeOf child Is MaterialSkin.Controls.MaterialRadioButton Then toggles.Add(child)
+                           Next
+                       End While
+                       Assert.NotEmpty(toggles)
+                       For Each toggle In toggles
+                           Dim inside = toggle.Parent.RectangleToScreen(toggle.Parent.ClientRectangle)
+                           Assert.True(toggle.RectangleToScreen(toggle.ClientRectangle).Right <= Math.Min(inside.Right, page.RectangleToScreen(page.ClientRectangle).Right), toggle.Name)
+                       Next
+                   Next
+                   forms.Form3.Hide()
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub RadioButtonsSetTheCopyFormatThemeAndTrayIcon()
         Ui.Run(Sub()
                    Dim forms = Ui.Started()
