@@ -2,6 +2,10 @@ Public Class UpdateTests
 
     ''' <summary>Form1's update check against stubs/update-server serving a version (none: not running).</summary>
     Private Shared Sub Check(form1 As Form1, version As String)
+        ' Form1_Load's own check must be over first: it would answer from the same server, from another thread.
+        While form1.BackgroundWorker1.IsBusy
+            Ui.Pump(50)
+        End While
         Dim server As Process = Nothing
         If version IsNot Nothing Then
             Dim exe As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(UpdateTests).Assembly.Location), "../../../../stubs/update-server/bin/Debug/net48/UpdateServer.exe")
