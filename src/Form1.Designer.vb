@@ -118,6 +118,7 @@ Partial Class Form1
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(0, 0)
         Me.RichTextBox1.TabIndex = 7
+        Me.RichTextBox1.TabStop = False
         Me.RichTextBox1.Text = resources.GetString("RichTextBox1.Text")
         Me.RichTextBox1.WordWrap = False
         '

@@ -73,4 +73,29 @@ Public Class GrabTests
                    MySettings.Default.Reset()
                End Sub)
     End Sub
+
+    <Fact>
+    Sub TheWheelOverTheWindowAfterAGrabLeavesItOpen()
+        Ui.Run(Sub()
+                   Dim forms = Ui.Started()
+                   Dim failure As Exception = Nothing
+                   Dim record As ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
+                   AddHandler Application.ThreadException, record
+                   forms.Form3.Show()
+                   Dim window = Swatch(Color.FromArgb(30, 144, 255))
+                   Ui.Press("alt+c")
+                   ClickOnSwatch(forms.Form4)
+                   Ui.Pump(300)
+                   Dim middle = forms.Form3.PointToScreen(New Point(forms.Form3.Width \ 2, forms.Form3.Height \ 2))
+                   Process.Start("xdotool", $"mousemove {middle.X} {middle.Y} click 5 click 4").WaitForExit()
+                   Ui.Pump(300)
+                   RemoveHandler Application.ThreadException, record
+                   Assert.Null(failure)
+                   Assert.True(forms.Form3.Visible)
+                   Assert.Equal("#1E90FF", MySettings.Default.RC1)
+                   forms.Form3.Hide()
+                   window.Close()
+                   MySettings.Default.Reset()
+               End Sub)
+    End Sub
 End Class
