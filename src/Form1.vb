@@ -365,7 +365,7 @@ skip:
 
         ' Point.ToString gives "{X=12,Y=34}". Splitting on "{" and "," and then trimming "X=" and
         ' "Y=" leaves "12" and "34".
-        Dim stringPos As String = PointToClient(Cursor.Position).ToString
+        Dim stringPos As String = Cursor.Position.ToString
 
         Dim PosArray() As String = Split(stringPos, "{")
         Dim PosBar As String = PosArray(1)
@@ -448,6 +448,8 @@ skip:
             Dim Version As String
             strCgVer = strL.ReadToEnd
             strCgLastVer = strL.ReadToEnd
+            strL.Close()
+            persResp.Close()
             ' The reply must contain "<cg>" and "<cglink>" tags. The text after "<cg>" up to "<"
             ' is the version line, and its first space-separated word is the version shown in the
             ' balloon.
@@ -475,6 +477,8 @@ skip:
                 Dim str2 As New IO.StreamReader(str)
                 Dim strURL As String
                 strURL = str2.ReadToEnd
+                str2.Close()
+                persResponse.Close()
                 Dim arr3() As String = Split(strURL, "<cglink>")
                 Dim strarray3 As String = arr3(1)
                 UpdateURL = strarray3.Split("<")(0)

@@ -195,6 +195,7 @@ Partial Public Class Form3
             Panel2.BackColor = Color.FromArgb(40, 40, 40)
             Panel8.BackColor = Color.FromArgb(40, 40, 40)
             Panel_COLOURS.BackColor = Color.FromArgb(42, 43, 43)
+            SelectedColour.BackColor = Color.White
             Dropper.BackColor = Color.White
             Dropper.BackgroundImage = My.Resources.Dropper_Black
             ' Same reset as in the light branch. It happens on every call, not only when the theme
