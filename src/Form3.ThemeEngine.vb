@@ -1,5 +1,4 @@
 Imports System.Drawing.Imaging
-Imports hslColour
 Imports MaterialSkin
 Imports Microsoft.Win32
 
