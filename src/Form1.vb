@@ -43,7 +43,7 @@ Public Class Form1
     ''' Each pair of hex digits becomes one channel from 0 to 255. For example, "#1E90FF" gives 30,
     ''' 144, 255. Missing digits read as 0, because Val("&amp;H") is 0.
     ''' </summary>
-    Public Function ConvertToRbg(ByVal HexColor As String) As System.Drawing.Color
+    Public Function ConvertToRgb(ByVal HexColor As String) As System.Drawing.Color
         'Converts hex colour value to rgb
         Dim Red As String
         Dim Green As String

@@ -25,7 +25,7 @@ Partial Public Class Form3
         For Each kind As String In {"RC", "PC"}
             For i As Integer = 1 To 8
                 Dim code As String = My.Settings(kind & i)
-                Controls.Find(kind & i & "_Panel", True)(0).BackColor = If(code = "", Color.Transparent, Form1.ConvertToRbg(code))
+                Controls.Find(kind & i & "_Panel", True)(0).BackColor = If(code = "", Color.Transparent, Form1.ConvertToRgb(code))
             Next
         Next
     End Sub

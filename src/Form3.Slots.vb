@@ -44,7 +44,7 @@ Partial Public Class Form3
     Private Sub Slot_Click(sender As Object, e As EventArgs) Handles RC1_Panel.Click, RC2_Panel.Click, RC3_Panel.Click, RC4_Panel.Click, RC5_Panel.Click, RC6_Panel.Click, RC7_Panel.Click, RC8_Panel.Click, PC1_Panel.Click, PC2_Panel.Click, PC3_Panel.Click, PC4_Panel.Click, PC5_Panel.Click, PC6_Panel.Click, PC7_Panel.Click, PC8_Panel.Click
         Dim code As String = My.Settings(sender.Name.Replace("_Panel", ""))
         If code = "" Then Exit Sub
-        Dim colour As Color = Form1.ConvertToRbg(code)
+        Dim colour As Color = Form1.ConvertToRgb(code)
         ShowColour(colour)
         If My.Settings.CopyWhenClicked = True Then
             CopyColour(colour)
@@ -128,7 +128,7 @@ Partial Public Class Form3
     ''' and the slot in step until it closes.
     ''' </summary>
     Private Sub MenuItem3_Click(sender As Object, e As EventArgs) Handles MenuItem3.Click
-        SetBoxes(Form1.ConvertToRbg(My.Settings(SlotSetting(RCSender))))
+        SetBoxes(Form1.ConvertToRgb(My.Settings(SlotSetting(RCSender))))
         Panel24.BringToFront()
         Timer4.Enabled = True
     End Sub
