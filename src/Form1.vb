@@ -229,9 +229,9 @@ skip:
 
         'Multimonitor 
 
-        Dim strCount As Integer = System.Windows.Forms.Screen.AllScreens.Length
+        Dim screenCount As Integer = System.Windows.Forms.Screen.AllScreens.Length
 
-        If strCount > 1 Then
+        If screenCount > 1 Then
             ' The prompt appears only when the interface is off and the question has never been
             ' answered. Either answer sets MultiMonitorPrompt, so the user is asked once.
             If My.Settings.MultiMonitorPrompt = False And My.Settings.MultiMonitor = False Then
@@ -290,7 +290,7 @@ skip:
                     TimerEnabled = False
                 End If
                 Form3.Timer1.Enabled = True
-                Form3.DropperSender = 0
+                Form3.DropperSender = "0"
                 Form4.Show()
                 If My.Settings.MultiMonitor = True Then
                     Form2.Show()
@@ -310,8 +310,7 @@ skip:
         ' KeysConverter takes a key name such as "G". An unrecognised name throws rather than
         ' returning a default.
         Dim converter As New KeysConverter()
-        Dim selKey As Keys = CType(converter.ConvertFrom(theKey), Keys)
-        Return selKey
+        Return converter.ConvertFrom(theKey)
     End Function
 
     Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
@@ -337,8 +336,7 @@ skip:
         Dim screenHeight As Integer
         screenHeight = Screen.PrimaryScreen.Bounds.Height
 
-        Dim xMapper As Long
-        xMapper = GetCursorPos(mousepos)
+        GetCursorPos(mousepos)
         ' GetCursorPos fills mousepos by reference with screen coordinates.
         Dim xPixelDist As Integer = total - (mousepos.X)
         Dim yPixelDist As Integer = screenHeight - (mousepos.Y)
@@ -377,8 +375,7 @@ skip:
         Dim yPos As String = PosBarY.Split("}")(0)
         yPos = yPos.Replace("Y=", "")
 
-        Dim xMapper As Long
-        xMapper = GetCursorPos(mousepos)
+        GetCursorPos(mousepos)
         ' xPos and yPos are strings, so they are converted to numbers implicitly for this
         ' arithmetic.
         Dim xPixelDist As Integer = total - xPos
@@ -410,10 +407,10 @@ skip:
 
     Private Sub NotifyIcon1_MouseClick(sender As Object, e As MouseEventArgs) Handles NotifyIcon1.MouseClick
         'Calculates form position
-        Dim routsite As Integer = Screen.PrimaryScreen.WorkingArea.Width - Form3Width
+        Dim formLeft As Integer = Screen.PrimaryScreen.WorkingArea.Width - Form3Width
         ' Form3 is placed at the bottom-right of the primary working area. For example, a
         ' 1920x1040 area and a 400x600 form give (1520, 440).
-        Dim boutsite As Integer = Screen.PrimaryScreen.WorkingArea.Height - Form3Height
+        Dim formTop As Integer = Screen.PrimaryScreen.WorkingArea.Height - Form3Height
 
         'Shows form
         Form3.Show()
@@ -428,7 +425,7 @@ skip:
 
         'Resets form position
         If My.Settings.RememberPosition = False Then
-            Form3.Location = New Point(routsite, boutsite)
+            Form3.Location = New Point(formLeft, formTop)
         End If
 
     End Sub
@@ -454,11 +451,11 @@ skip:
             ' is the version line, and its first space-separated word is the version shown in the
             ' balloon.
             Dim arr() As String = Split(strCgVer, "<cg>")
-            Dim strarray As String = arr(1)
-            strCgLastVer = strarray.Split("<")(0)
+            Dim cgBar As String = arr(1)
+            strCgLastVer = cgBar.Split("<")(0)
             Dim arr2() As String = Split(strCgVer, "<cg>")
-            Dim strarray2 As String = arr2(1)
-            strCgVer = strarray2.Split(" ")(0)
+            Dim cgBar2 As String = arr2(1)
+            strCgVer = cgBar2.Split(" ")(0)
             Version = Application.ProductVersion
             ' This is Contains, not equality. Any version line that includes the running
             ' ProductVersion counts as current.
@@ -466,22 +463,20 @@ skip:
                 UpdateURL = "None"
                 UpdateAvailable = False
             Else
-                Dim strPORT As System.Net.HttpWebRequest
+                Dim linkReq As System.Net.HttpWebRequest
                 ' The same address is requested a second time to read the download link between
                 ' "<cglink>" and the next "<".
-                strPORT = System.Net.HttpWebRequest.Create("https://updates.example/colourgrab/latest")
+                linkReq = System.Net.HttpWebRequest.Create("https://updates.example/colourgrab/latest")
                 Dim persResponse As Net.WebResponse
-                persResponse = strPORT.GetResponse
-                Dim str As IO.Stream
-                str = persResponse.GetResponseStream
-                Dim str2 As New IO.StreamReader(str)
+                persResponse = linkReq.GetResponse
+                Dim str2 As New IO.StreamReader(persResponse.GetResponseStream)
                 Dim strURL As String
                 strURL = str2.ReadToEnd
                 str2.Close()
                 persResponse.Close()
                 Dim arr3() As String = Split(strURL, "<cglink>")
-                Dim strarray3 As String = arr3(1)
-                UpdateURL = strarray3.Split("<")(0)
+                Dim linkBar As String = arr3(1)
+                UpdateURL = linkBar.Split("<")(0)
                 NotifyIcon1.BalloonTipTitle = "Update Available"
                 NotifyIcon1.BalloonTipText = "ColourGrab " + strCgVer + " is available for download. Click on the download button in the app settings window to download."
                 NotifyIcon1.BalloonTipIcon = ToolTipIcon.Info
@@ -508,7 +503,7 @@ skip:
             Dim AOT As String
             Dim SIT As String
             Dim CWC As String
-            Dim CTH As String
+            Dim RP As String
             Dim DM As String
             Dim MultiMonitor As String
             Dim MultiMonitorPrompt As String
@@ -546,9 +541,9 @@ skip:
             Dim MyTheme As String = My.Settings.Theme
             Dim MyCTC = My.Settings.CTC
             If My.Settings.RememberPosition = True Then
-                CTH = "True"
+                RP = "True"
             Else
-                CTH = "False"
+                RP = "False"
             End If
             Dim TrayIconColour As String = My.Settings.TrayIcon
             If My.Settings.HotKey_Alt = True Then
@@ -589,7 +584,7 @@ skip:
             RichTextBox1.Text = RichTextBox1.Text + "<DarkMode>" + DM + "</DarkMode>" + vbNewLine
             RichTextBox1.Text = RichTextBox1.Text + "<Theme>" + MyTheme + "</Theme>" + vbNewLine
             RichTextBox1.Text = RichTextBox1.Text + "<CTC>" + MyCTC + "</CTC>" + vbNewLine
-            RichTextBox1.Text = RichTextBox1.Text + "<RememberPosition>" + CTH + "</RememberPosition>" + vbNewLine
+            RichTextBox1.Text = RichTextBox1.Text + "<RememberPosition>" + RP + "</RememberPosition>" + vbNewLine
             RichTextBox1.Text = RichTextBox1.Text + "<TrayIcon>" + TrayIconColour + "</TrayIcon>" + vbNewLine
             RichTextBox1.Text = RichTextBox1.Text + "<HotKey_Alt>" + CG_HK_Alt + "</HotKey_Alt>" + vbNewLine
             RichTextBox1.Text = RichTextBox1.Text + "<HotKey_Chr>" + CG_HK_Chr + "</HotKey_Chr>" + vbNewLine
@@ -638,10 +633,10 @@ skip:
             Dim CG_CWC As String
             Dim CG_DM As String
             Dim CG_AOT As String
-            Dim CG_CTH As String
-            Dim CG_MC As String
+            Dim CG_RP As String
+            Dim CG_TI As String
             Dim CG_Theme As String
-            Dim CG_TC As String
+            Dim CG_CTC As String
             Dim MultiMonitor As String
             Dim MultiMonitorPrompt As String
 
@@ -693,16 +688,16 @@ skip:
             CG_Theme = LnBarTHE.Split("<")(0)
 
             Dim LnArrayCTC() As String = Split(RichTextBox1.Text, "<CTC>")
-            Dim LnBarCTH As String = LnArrayCTC(1)
-            CG_TC = LnBarCTH.Split("<")(0)
+            Dim LnBarCTC As String = LnArrayCTC(1)
+            CG_CTC = LnBarCTC.Split("<")(0)
 
-            Dim LnArrayAOT() As String = Split(RichTextBox1.Text, "<RememberPosition>")
-            Dim LnBarAOT As String = LnArrayAOT(1)
-            CG_CTH = LnBarAOT.Split("<")(0)
+            Dim LnArrayRP() As String = Split(RichTextBox1.Text, "<RememberPosition>")
+            Dim LnBarRP As String = LnArrayRP(1)
+            CG_RP = LnBarRP.Split("<")(0)
 
             Dim LnArrayTI() As String = Split(RichTextBox1.Text, "<TrayIcon>")
             Dim LnBarTI As String = LnArrayTI(1)
-            CG_MC = LnBarTI.Split("<")(0)
+            CG_TI = LnBarTI.Split("<")(0)
 
             Dim LnArrayHKAlt() As String = Split(RichTextBox1.Text, "<HotKey_Alt>")
             Dim LnBarHKAlt As String = LnArrayHKAlt(1)
@@ -723,24 +718,24 @@ skip:
             MultiMonitorPrompt = LnBarMultiMonPrompt.Split("<")(0)
 
             Dim PCArray() As String = Split(RichTextBox1.Text, "<PC1>")
-            Dim strarray As String = PCArray(1)
-            CG_PC1 = strarray.Split("<")(0)
+            Dim PCBar As String = PCArray(1)
+            CG_PC1 = PCBar.Split("<")(0)
 
             Dim PCArray2() As String = Split(RichTextBox1.Text, "<PC2>")
-            Dim strarray2 As String = PCArray2(1)
-            CG_PC2 = strarray2.Split("<")(0)
+            Dim PCBar2 As String = PCArray2(1)
+            CG_PC2 = PCBar2.Split("<")(0)
 
             Dim PCArray3() As String = Split(RichTextBox1.Text, "<PC3>")
-            Dim strarray3 As String = PCArray3(1)
-            CG_PC3 = strarray3.Split("<")(0)
+            Dim PCBar3 As String = PCArray3(1)
+            CG_PC3 = PCBar3.Split("<")(0)
 
             Dim PCArray4() As String = Split(RichTextBox1.Text, "<PC4>")
-            Dim strarray4 As String = PCArray4(1)
-            CG_PC4 = strarray4.Split("<")(0)
+            Dim PCBar4 As String = PCArray4(1)
+            CG_PC4 = PCBar4.Split("<")(0)
 
-            Dim LnArrayAOT2() As String = Split(RichTextBox1.Text, "<AOT>")
-            Dim LnBarAOT2 As String = LnArrayAOT2(1)
-            CG_AOT = LnBarAOT2.Split("<")(0)
+            Dim LnArrayAOT() As String = Split(RichTextBox1.Text, "<AOT>")
+            Dim LnBarAOT As String = LnArrayAOT(1)
+            CG_AOT = LnBarAOT.Split("<")(0)
 
             ' Nothing is assigned to My.Settings until every tag above has parsed. A missing tag
             ' throws on index (1) and jumps to SkipToEnd, which leaves all settings as they were.
@@ -756,13 +751,13 @@ skip:
             My.Settings.PC3 = CG_PC3
             My.Settings.PC4 = CG_PC4
             My.Settings.Theme = CG_Theme
-            My.Settings.CTC = CG_TC
+            My.Settings.CTC = CG_CTC
             If My.Settings.CTC = "HEX" Then
                 Form3.MaterialRadioButton4.Checked = True
             Else
                 Form3.MaterialRadioButton2.Checked = True
             End If
-            My.Settings.TrayIcon = CG_MC
+            My.Settings.TrayIcon = CG_TI
             If My.Settings.TrayIcon = "black" Then
                 Form3.MaterialRadioButton6.Checked = True
             ElseIf My.Settings.TrayIcon = "coloursmall" Then
@@ -791,7 +786,7 @@ skip:
                 Form3.MaterialCheckBox2.Checked = False
             End If
 
-            If CG_CTH = "True" Then
+            If CG_RP = "True" Then
                 My.Settings.RememberPosition = True
                 Form3.MaterialCheckBox4.Checked = True
             Else
@@ -832,9 +827,9 @@ skip:
             End If
 
             'Multimonitors
-            Dim strCount As Integer = System.Windows.Forms.Screen.AllScreens.Length
+            Dim screenCount As Integer = System.Windows.Forms.Screen.AllScreens.Length
 
-            If strCount > 1 Then
+            If screenCount > 1 Then
                 If My.Settings.MultiMonitorPrompt = False And My.Settings.MultiMonitor = False Then
                     'Prompt the user.
                     Dim msg As String
