@@ -57,10 +57,10 @@ Partial Public Class Form3
     ''' SAVE HOTKEY: the new key starts a grab from now on. A key name that is not one changes nothing.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        On Error GoTo L0
+        On Error GoTo skip
         Form1.HKChr = Form1.KeyFromString(TextBox2.Text.ToUpper())
         My.Settings.HotKey_Chr = TextBox2.Text.ToUpper()
-L0:
+skip:
     End Sub
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click

@@ -8,114 +8,113 @@ Partial Public Class Form3
     ''' with only the '#' optionally removed.
     ''' </summary>
     Private Sub MenuItem6_Click(sender As Object, e As EventArgs) Handles MenuItem6.Click
-        ' Any runtime error jumps straight to L0, so a failed read or clipboard write ends the
+        ' Any runtime error jumps straight to skip, so a failed read or clipboard write ends the
         ' handler with nothing copied and no message.
-        On Error GoTo L0
-        Dim ie As String
+        On Error GoTo skip
+        Dim code As String
         Select Case RCSender
             Case "1"
-                ie = My.Settings.RC1
+                code = My.Settings.RC1
                 ' When CopyHEXSign is False, every '#' in the stored text is removed, not just a
                 ' leading one. For example, "#1A2B3C" becomes "1A2B3C".
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "2"
-                ie = My.Settings.RC2
+                code = My.Settings.RC2
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "3"
-                ie = My.Settings.RC3
+                code = My.Settings.RC3
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "4"
-                ie = My.Settings.RC4
+                code = My.Settings.RC4
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "5"
-                ie = My.Settings.RC5
+                code = My.Settings.RC5
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "6"
-                ie = My.Settings.RC6
+                code = My.Settings.RC6
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "7"
-                ie = My.Settings.RC7
+                code = My.Settings.RC7
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "8"
-                ie = My.Settings.RC8
+                code = My.Settings.RC8
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P1"
-                ie = My.Settings.PC1
+                code = My.Settings.PC1
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P2"
-                ie = My.Settings.PC2
+                code = My.Settings.PC2
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P3"
-                ie = My.Settings.PC3
+                code = My.Settings.PC3
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P4"
-                ie = My.Settings.PC4
+                code = My.Settings.PC4
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P5"
-                ie = My.Settings.PC5
+                code = My.Settings.PC5
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P6"
-                ie = My.Settings.PC6
+                code = My.Settings.PC6
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P7"
-                ie = My.Settings.PC7
+                code = My.Settings.PC7
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
             Case "P8"
-                ie = My.Settings.PC8
+                code = My.Settings.PC8
                 If My.Settings.CopyHEXSign = False Then
-                    ie = ie.Replace("#", "")
+                    code = code.Replace("#", "")
                 End If
-                Clipboard.SetText(ie)
+                Clipboard.SetText(code)
         End Select
 ' This is the error target. Nothing runs after it, so every error in this handler is silently
 ' ignored.
-L0:
-1:
+skip:
     End Sub
 
     ''' <summary>
@@ -123,9 +122,9 @@ L0:
     ''' hex, with or without a '#'.
     ''' </summary>
     Private Sub MenuItem7_Click(sender As Object, e As EventArgs) Handles MenuItem7.Click
-        ' Errors are handled the same way as in the hex handler: they jump to L0 and nothing is
+        ' Errors are handled the same way as in the hex handler: they jump to skip and nothing is
         ' copied.
-        On Error GoTo L0
+        On Error GoTo skip
         ' Val returns a Double, which is stored here as text. That is why the concatenation below
         ' produces plain decimal numbers.
         Dim R As String, G As String, B As String
@@ -250,8 +249,7 @@ L0:
         End Select
 ' This is the error target. Nothing runs after it, so every error in this handler is silently
 ' ignored.
-L0:
-1:
+skip:
     End Sub
 
     ''' <summary>

@@ -159,7 +159,7 @@ Partial Public Class Form3
     ''' changes only with the colour; a malformed entry changes nothing.
     ''' </summary>
     Private Sub Timer4_Tick(sender As Object, e As EventArgs) Handles Timer4.Tick
-        On Error GoTo L0
+        On Error GoTo skip
         Dim colour As Color
         If TextBox1.Text <> BoxesHex Then
             Dim hex As String = TextBox1.Text.Replace("#", "")
@@ -172,7 +172,7 @@ Partial Public Class Form3
         SetBoxes(colour)
         My.Settings(SlotSetting(RCSender)) = TextBox1.Text
         ShowColours()
-L0:
+skip:
     End Sub
 
     ''' <summary>

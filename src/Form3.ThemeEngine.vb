@@ -328,9 +328,9 @@ Partial Public Class Form3
             ' such as Color.White comes back as its name, and a system colour as its system name,
             ' both with no "#". So this copies a hex code only if A100Code was built from ARGB
             ' values, for example Color.FromArgb(255, 64, 129) gives "#FF4081".
-            Clipboard.SetText(ColorTranslator.ToHtml(A100Code).ToString)
+            Clipboard.SetText(ColorTranslator.ToHtml(A100Code))
         Else
-            Dim hexcopy = ColorTranslator.ToHtml(A100Code).ToString
+            Dim hexcopy = ColorTranslator.ToHtml(A100Code)
             ' With the sign turned off, "#FF4081" becomes "FF4081". A known colour name has no
             ' "#", so it passes through unchanged.
             hexcopy = hexcopy.Replace("#", "")
@@ -355,9 +355,9 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub A200HEX_Click(sender As Object, e As EventArgs) Handles A200HEX.Click
         If My.Settings.CopyHEXSign = True Then
-            Clipboard.SetText(ColorTranslator.ToHtml(A200Code).ToString)
+            Clipboard.SetText(ColorTranslator.ToHtml(A200Code))
         Else
-            Dim hexcopy = ColorTranslator.ToHtml(A200Code).ToString
+            Dim hexcopy = ColorTranslator.ToHtml(A200Code)
             hexcopy = hexcopy.Replace("#", "")
             Clipboard.SetText(hexcopy)
         End If
@@ -372,9 +372,9 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub A400HEX_Click(sender As Object, e As EventArgs) Handles A400HEX.Click
         If My.Settings.CopyHEXSign = True Then
-            Clipboard.SetText(ColorTranslator.ToHtml(A400Code).ToString)
+            Clipboard.SetText(ColorTranslator.ToHtml(A400Code))
         Else
-            Dim hexcopy = ColorTranslator.ToHtml(A400Code).ToString
+            Dim hexcopy = ColorTranslator.ToHtml(A400Code)
             hexcopy = hexcopy.Replace("#", "")
             Clipboard.SetText(hexcopy)
         End If
@@ -389,9 +389,9 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub A700HEX_Click(sender As Object, e As EventArgs) Handles A700HEX.Click
         If My.Settings.CopyHEXSign = True Then
-            Clipboard.SetText(ColorTranslator.ToHtml(A700Code).ToString)
+            Clipboard.SetText(ColorTranslator.ToHtml(A700Code))
         Else
-            Dim hexcopy = ColorTranslator.ToHtml(A700Code).ToString
+            Dim hexcopy = ColorTranslator.ToHtml(A700Code)
             hexcopy = hexcopy.Replace("#", "")
             Clipboard.SetText(hexcopy)
         End If
